@@ -23,7 +23,7 @@ Module ModAux
     Public Sub CarregaEmpresa()
         dse = New DataSet
         Try
-            dse.ReadXml(Application.StartupPath & "\Empresas.xml")
+            dse.ReadXml(Application.StartupPath & "/Empresas.xml")
             dte = dse.Tables("Empresa")
         Catch ex As IO.FileNotFoundException
             ' Only a missing file is caught. The new table keeps the name Empresa that the load

@@ -142,7 +142,7 @@ Public Class frmCrachas
         ds = New DataSet()
         Try
             'carrega dados
-            ds.ReadXml(Application.StartupPath + "\Funcionarios.xml")
+            ds.ReadXml(Application.StartupPath + "/Funcionarios.xml")
             'select da tabela no dataset
             dt = ds.Tables("Funcionario")
         Catch ex As System.IO.FileNotFoundException
@@ -198,8 +198,8 @@ Public Class frmCrachas
             ' The file is copied into a new Bitmap and the original disposed at once.
             ' Image.FromFile keeps the file locked while the image lives, and Salvar and Excluir
             ' must overwrite or delete it.
-            If Dir(Application.StartupPath & "\Fotos\" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
-                imagem = Image.FromFile(Application.StartupPath & "\Fotos\" & .txtCodigo.Text & ".jpg")
+            If Dir(Application.StartupPath & "/Fotos/" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
+                imagem = Image.FromFile(Application.StartupPath & "/Fotos/" & .txtCodigo.Text & ".jpg")
                 bmp = New Bitmap(imagem)
                 imagem.Dispose()
                 PictureBox1.Image = bmp
@@ -362,7 +362,7 @@ Public Class frmCrachas
             .GroupBox2.Enabled = True
             ''''''''''''''''''''''''''''''''
             'limpa a foto caso nao exista o aquivo
-            If Dir(Application.StartupPath & "\Fotos\" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) = "" Then
+            If Dir(Application.StartupPath & "/Fotos/" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) = "" Then
                 .PictureBox1.Image = Nothing
             End If
             ''''''''''''''''''''''''''''''''
@@ -446,8 +446,8 @@ Public Class frmCrachas
             Else
                 With Me.gridFuncionarios
                     'apaga a foto caso exista o aquivo
-                    If Dir(Application.StartupPath & "\Fotos\" & txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
-                        Kill(Application.StartupPath & "\Fotos\" & txtCodigo.Text & ".jpg")
+                    If Dir(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
+                        Kill(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg")
                     End If
                     ' Edits go through the grid cells of the current row, which write into the
                     ' bound dt row that WriteXml saves. posicao is not used here.
@@ -461,16 +461,16 @@ Public Class frmCrachas
             End If
             'grava no disco
             ds.DataSetName = "TabFuncionarios"
-            ds.WriteXml(Application.StartupPath & "\Funcionarios.xml")
+            ds.WriteXml(Application.StartupPath & "/Funcionarios.xml")
             'cria pasta fotos caso não exista
-            If Dir(Application.StartupPath & "\Fotos", FileAttribute.Directory) = "" Then
-                MkDir(Application.StartupPath & "\Fotos")
+            If Dir(Application.StartupPath & "/Fotos", FileAttribute.Directory) = "" Then
+                MkDir(Application.StartupPath & "/Fotos")
             End If
             'salva foto
             If Not IsNothing(.PictureBox1.Image) Then
                 Dim formato As System.Drawing.Imaging.ImageFormat
                 formato = Imaging.ImageFormat.Jpeg
-                .PictureBox1.Image.Save(Application.StartupPath & "\Fotos\" & txtCodigo.Text & ".jpg", formato)
+                .PictureBox1.Image.Save(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg", formato)
             End If
 
         End With
@@ -544,7 +544,7 @@ trataerro:
         On Error Resume Next
         ' When no photo exists, FromFile fails and each following line is skipped, so foto is set
         ' to Nothing.
-        img = Image.FromFile(Application.StartupPath & "\Fotos\" & txtCodigo.Text & ".jpg")
+        img = Image.FromFile(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg")
         bmp = New Bitmap(img)
         img.Dispose()
         With frmGerar
@@ -557,7 +557,7 @@ trataerro:
             bmp = Nothing
             .frm = Me
             ' The logo file is named after the company code selected in cboEmpresa.
-            img = Image.FromFile(Application.StartupPath & "\logotipos\" & cboEmpresa.SelectedValue & ".jpg")
+            img = Image.FromFile(Application.StartupPath & "/logotipos/" & cboEmpresa.SelectedValue & ".jpg")
             bmp = New Bitmap(img)
             img.Dispose()
             .logo = bmp
@@ -608,8 +608,8 @@ trataerro:
             'confima necessidade de apagar
             If MsgBox("Deseja excluir o Funcionario " & .Rows(.CurrentRow.Index).Cells(1).Value & "?", MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
                 'apaga a foto
-                If Dir(Application.StartupPath & "\Fotos\" & .Rows(.CurrentRow.Index).Cells(0).Value & ".jpg", FileAttribute.Archive) <> "" Then
-                    Kill(Application.StartupPath & "\Fotos\" & .Rows(.CurrentRow.Index).Cells(0).Value & ".jpg")
+                If Dir(Application.StartupPath & "/Fotos/" & .Rows(.CurrentRow.Index).Cells(0).Value & ".jpg", FileAttribute.Archive) <> "" Then
+                    Kill(Application.StartupPath & "/Fotos/" & .Rows(.CurrentRow.Index).Cells(0).Value & ".jpg")
                 End If
 
 
@@ -621,7 +621,7 @@ trataerro:
                 Me.cmdUltimo.PerformClick()
                 Me.preencheForm()
                 ds.DataSetName = "TabFuncionarios"
-                ds.WriteXml(Application.StartupPath & "\Funcionarios.xml")
+                ds.WriteXml(Application.StartupPath & "/Funcionarios.xml")
                 lbMsg.Text = "Funcionario excluido com sucesso"
             End If
 
@@ -860,7 +860,7 @@ trataerro:
     Private Sub IndiceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IndiceToolStripMenuItem.Click
         On Error GoTo trataerro
             ' Opens the help file with whatever program is associated with .chm files.
-            System.Diagnostics.Process.Start(Application.StartupPath & "\ajuda.chm")
+            System.Diagnostics.Process.Start(Application.StartupPath & "/ajuda.chm")
 
         Exit Sub
 trataerro:

@@ -124,13 +124,13 @@ Public Class frmEmpresas
       .cmdAlterar.Visible = True
       .cmdCancelar.Visible = False
 
-      If Dir$(Application.StartupPath & "\Logotipos\" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
+      If Dir$(Application.StartupPath & "/Logotipos/" & .txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
         Dim imagem As Image
         Dim bmp As Bitmap
         ' Copying into a new Bitmap and disposing the loaded one releases the file lock that
         ' Bitmap.FromFile holds. Without it, the Kill and Save in cmdSalvar_Click on this same
         ' path would hit a locked file.
-        imagem = Bitmap.FromFile(Application.StartupPath & "\Logotipos\" & .txtCodigo.Text & ".jpg")
+        imagem = Bitmap.FromFile(Application.StartupPath & "/Logotipos/" & .txtCodigo.Text & ".jpg")
         bmp = New Bitmap(imagem)
         imagem.Dispose()
         PictureBox1.Image = bmp
@@ -207,8 +207,8 @@ Public Class frmEmpresas
         With .gridEmpresa
           ' The existing logo is removed first. The picture shown is then written back under the
           ' same name, or no file is left if the picture is empty.
-          If Dir$(Application.StartupPath & "\Logotipos\" & txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
-            Kill(Application.StartupPath & "\Logotipos\" & txtCodigo.Text & ".jpg")
+          If Dir$(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg", FileAttribute.Archive) <> "" Then
+            Kill(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg")
           End If
           ' Edits go through the bound grid cells, which update the rows of dte that are written
           ' below.
@@ -223,17 +223,17 @@ Public Class frmEmpresas
       ' DataSetName becomes the XML root element. The whole file is rewritten on every save,
       ' before the logo is written.
       dse.DataSetName = "TabEmpresa"
-      dse.WriteXml(Application.StartupPath & "\Empresas.xml")
+      dse.WriteXml(Application.StartupPath & "/Empresas.xml")
 
-      If Dir$(Application.StartupPath & "\Logotipos", FileAttribute.Directory) = "" Then
-        MkDir(Application.StartupPath & "\Logotipos")
+      If Dir$(Application.StartupPath & "/Logotipos", FileAttribute.Directory) = "" Then
+        MkDir(Application.StartupPath & "/Logotipos")
       End If
 
       If Not IsNothing(.PictureBox1.Image) Then
         ' Any chosen format (jpg, png, bmp) is saved as JPEG under <code>.jpg, the only name
         ' preencheForm looks for.
         imageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
-        .PictureBox1.Image.Save(Application.StartupPath & "\Logotipos\" & txtCodigo.Text & ".jpg", imageFormat)
+        .PictureBox1.Image.Save(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg", imageFormat)
       End If
     End With
     cmdUltimo.PerformClick()
@@ -273,7 +273,7 @@ trataerro:
     alteracao = True
     ' preencheForm puts the ImageList placeholder in the picture when no logo file exists.
     ' Clearing it here stops cmdSalvar_Click from saving that placeholder as this company's logo.
-    If Dir$(Application.StartupPath & "\Logotipos\" & txtCodigo.Text & ".jpg", FileAttribute.Archive) = "" Then
+    If Dir$(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg", FileAttribute.Archive) = "" Then
       PictureBox1.Image = Nothing
     End If
   End Sub
