@@ -557,7 +557,7 @@ trataerro:
             bmp = Nothing
             .frm = Me
             ' The logo file is named after the company code selected in cboEmpresa.
-            img = Image.FromFile(Application.StartupPath & "/logotipos/" & cboEmpresa.SelectedValue & ".jpg")
+            img = Image.FromFile(Application.StartupPath & "/Logotipos/" & cboEmpresa.SelectedValue & ".jpg")
             bmp = New Bitmap(img)
             img.Dispose()
             .logo = bmp
