@@ -5,7 +5,7 @@ Public Class frmCrachas
     Dim alteracao As Boolean
     Dim caminho As String
     Dim filtrando As Boolean
-    Dim bs As BindingSource
+    Dim bs As New BindingSource
     Dim panloc As Point
     Dim curloc As Point
 

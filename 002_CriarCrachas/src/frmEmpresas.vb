@@ -4,7 +4,7 @@ Public Class frmEmpresas
   Public posicao As Integer
   Dim alteracao As Boolean
   Dim filtrando As Boolean
-  Dim bs As BindingSource
+  Dim bs As New BindingSource
 
   ''' <summary>
   ''' Records the panel and cursor positions that Timer1_Tick measures movement from.

@@ -9,6 +9,14 @@ Module Programa
     ''' <summary>The runner is started from the output folder, beside CriarCrachas.exe.</summary>
     Public ReadOnly Pasta As String = Application.StartupPath
 
+    ''' <summary>
+    ''' From each start on, every message box is answered with Resposta and its text kept in
+    ''' Mensagens, so that no test waits on one.
+    ''' </summary>
+    Public Mensagens As New List(Of String)
+    Public Resposta As DialogResult
+    Private relogio As Timer
+
     Public Sub LimparDados()
         For Each arquivo In {"Funcionarios.xml", "Empresas.xml"}
             File.Delete(Path.Combine(Pasta, arquivo))
@@ -36,12 +44,27 @@ Module Programa
         ds.WriteXml(Path.Combine(Pasta, arquivo))
     End Sub
 
+    ''' <summary>Two companies and three employees, as the tests use them.</summary>
+    Public Sub GravarExemplo()
+        GravarDados({({"000001", "Alfa Ltda", "11222333000181", "Rua A, 1", "1133334444", "1155556666"}),
+                     ({"000002", "Beta SA", "22333444000172", "Rua B, 2", "2133334444", "2155556666"})},
+                    {({"000001", "Ana Souza", "12345678909", "111", "SSP", "000001"}),
+                     ({"000002", "Bruno Lima", "98765432100", "222", "SSP", "000002"}),
+                     ({"000003", "Carla Dias", "11144477735", "333", "DETRAN", "000002"})})
+    End Sub
+
     ''' <summary>
     ''' Starts the program as My.Application does: its OnCreateMainForm makes the main window,
     ''' which is then shown.
     ''' </summary>
     Public Function Iniciar() As CriarCrachas.frmCrachas
         Fechar()
+        Mensagens.Clear()
+        Resposta = DialogResult.OK
+        If relogio IsNot Nothing Then relogio.Dispose()
+        relogio = New Timer With {.Interval = 50}
+        AddHandler relogio.Tick, AddressOf Responder
+        relogio.Start()
         Dim app = CriarCrachas.My.MyProject.Application
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
@@ -61,23 +84,11 @@ Module Programa
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs acao, answers each message box it shows, and returns their texts.</summary>
-    Public Function Responder(acao As Action, Optional resposta As DialogResult = DialogResult.OK) As List(Of String)
-        Dim textos As New List(Of String)
-        Dim relogio As New Timer With {.Interval = 50}
-        AddHandler relogio.Tick,
-            Sub()
-                For Each caixa In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    textos.Add(caixa.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(caixa))
-                    caixa.DialogResult = resposta
-                Next
-            End Sub
-        relogio.Start()
-        Try
-            acao()
-        Finally
-            relogio.Dispose()
-        End Try
-        Return textos
-    End Function
+
+    Private Sub Responder(sender As Object, e As EventArgs)
+        For Each caixa In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Mensagens.Add(caixa.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(caixa))
+            caixa.DialogResult = Resposta
+        Next
+    End Sub
 End Module
