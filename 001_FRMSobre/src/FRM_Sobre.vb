@@ -8,7 +8,8 @@ Public Class FRM_Sobre
     ''' [Dispose dessa tela]
     ''' </summary>
     Private Sub FRM_Sobre_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-
+        ' Gives the calling form back; with no frm, Load has already closed this window.
+        If Not IsNothing(frm) Then frm.Enabled = True
     End Sub
 
     ''' <summary>
