@@ -72,11 +72,26 @@ Public Class frmGerar
         Dim Bm As New Bitmap(Panel1.Width, Panel1.Height)
 
         Panel1.DrawToBitmap(Bm, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
+        desenhaFilhos(Panel1, Bm, 0, 0)
         PictureBox1.Image = Bm
         ' imagem keeps the unzoomed snapshot, so each zoom scales from it and not from an earlier
         ' result.
         imagem = Bm
     End Sub
+    ''' <summary>
+    ''' Draws each child of pai, and its own children, onto Bm at its place in Panel1, the last in
+    ''' z-order first. Mono's DrawToBitmap paints only the control itself.
+    ''' </summary>
+    Private Sub desenhaFilhos(ByVal pai As Control, ByVal Bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        Dim i As Integer
+        For i = pai.Controls.Count - 1 To 0 Step -1
+            With pai.Controls(i)
+                .DrawToBitmap(Bm, New Rectangle(x + .Left, y + .Top, .Width, .Height))
+                desenhaFilhos(pai.Controls(i), Bm, x + .Left, y + .Top)
+            End With
+        Next
+    End Sub
+
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         On Error Resume Next
         ' Prints the zoomed preview, so printed size follows the zoom setting.
