@@ -613,9 +613,9 @@ trataerro:
                 End If
 
 
-                ' Removing the grid row removes the bound dt row, which the WriteXml below then
-                ' persists.
-                .Rows.RemoveAt(.CurrentRow.Index)
+                ' Deleting the bound dt row removes the grid row, and the WriteXml below then
+                ' persists it. Mono's Rows.RemoveAt leaves the bound row in dt.
+                CType(.CurrentRow.DataBoundItem, DataRowView).Delete()
                 posicao = -1
                 'volta para ultimo registro
                 Me.cmdUltimo.PerformClick()
