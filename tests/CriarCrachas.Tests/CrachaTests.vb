@@ -36,6 +36,10 @@ Public Class CrachaTests
         Dim vermelho = Cor(imagem, cracha.ImFoto), azul = Cor(imagem, cracha.ImLogo)
         Assert.True(vermelho.R > 200 AndAlso vermelho.B < 60, vermelho.ToString())
         Assert.True(azul.B > 200 AndAlso azul.R < 60, azul.ToString())
+        ' The number label is drawn (its box holds more than one colour) and the Zoom box lies inside the window.
+        Dim numero = cracha.lbMatricula, x0 = numero.Left + numero.Parent.Left, y0 = numero.Top + numero.Parent.Top
+        Assert.True((From x In Enumerable.Range(x0, numero.Width) From y In Enumerable.Range(y0, numero.Height) Select imagem.GetPixel(x, y)).Distinct().Count() > 1)
+        Assert.True(cracha.ClientRectangle.Contains(cracha.RectangleToClient(cracha.NumericUpDown1.RectangleToScreen(cracha.NumericUpDown1.ClientRectangle))))
         Assert.Contains(Enumerable.Range(0, cracha.lbFuncionariof.Width).Select(Function(x) imagem.GetPixel(cracha.lbFuncionariof.Left + x, cracha.lbFuncionariof.Top + cracha.lbFuncionariof.Height \ 2)), Function(c) c.R < 100 AndAlso c.G < 100)
 
         cracha.NumericUpDown1.Value = 200
