@@ -71,7 +71,8 @@ Public Class FRM_Sobre
                         Case 0
                             SO = "Windows 95."
                         Case 10
-                            If .Version.Revision.ToString = "2222A" Then
+                            ' Windows 98 SE is version 4.10.2222 A: build 2222, with "A" as its service pack.
+                            If .Version.Build = 2222 Then
                                 SO = "Windows 98 SE."
                             Else
                                 SO = "Windows 98."
@@ -102,9 +103,11 @@ Public Class FRM_Sobre
                                     SO = "Windows Seven"
                                 Case 2
                                     SO = "Windows 8"
+                                Case Else
+                                    SO = "Versão não reconhecida :"
                             End Select
-                        ' Majors 3 to 6 are named. Any other major gets this text, and an unlisted
-                        ' minor under 5 or 6 leaves SO empty.
+                        ' Majors 3 to 6 are named. Any other major, or a later minor under 6, gets
+                        ' this text; an unlisted minor under 5 leaves SO empty.
                         Case Else
                             SO = "Versão não reconhecida :"
                     End Select

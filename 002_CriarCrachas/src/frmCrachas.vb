@@ -133,6 +133,8 @@ Public Class frmCrachas
             .lbPosicao.Text = ""
             .lbMsg.Text = ""
             .lbFoto.Text = ""
+            ' The photo shown is released before the next one is loaded.
+            If Not IsNothing(.PictureBox1.Image) Then .PictureBox1.Image.Dispose()
             .PictureBox1.Image = Nothing
         End With
     End Sub
@@ -145,6 +147,8 @@ Public Class frmCrachas
             ds.ReadXml(Application.StartupPath + "/Funcionarios.xml")
             'select da tabela no dataset
             dt = ds.Tables("Funcionario")
+            ' A file saved with no rows holds no table, so it is made as on first use.
+            If dt Is Nothing Then Throw New System.IO.FileNotFoundException()
         Catch ex As System.IO.FileNotFoundException
             'cria aquivo no primeiro uso
             dt = New DataTable("Funcionario")
@@ -716,7 +720,6 @@ trataerro:
         On Error GoTo trataerro
         Dim consulta As String
         With Me
-            filtrando = True
             ' At least one field must be chosen, and each chosen field needs a value.
             If .cboCampo1.Text = "" And .cbocampo2.Text = "" Then
                 MsgBox("Selecione o campo para ser filtrado", vbExclamation, .Text)
@@ -767,12 +770,13 @@ trataerro:
             ' early.
             If .txtFiltro1.Text <> "" Then consulta = consulta & Replace(.txtFiltro1.Text, "'", "''") & "%'"
             'segundo campo (depois opratores logicos)
-            If .rdE1.Checked Then consulta = consulta & " AND "
-            If .rdOu1.Checked Then consulta = consulta & " OR "
+            If .rdE1.Checked And consulta <> "" Then consulta = consulta & " AND "
+            If .rdOu1.Checked And consulta <> "" Then consulta = consulta & " OR "
 
             If .cbocampo2.Text <> "" Then consulta = consulta & .cbocampo2.Text & " LIKE '%"
             If txtFiltro2.Text <> "" Then consulta = consulta & Replace(.txtFiltro2.Text, "'", "''") & "%'"
             bs.Filter = consulta
+            filtrando = True
             Filtro.Visible = False
             .cmdLimpa.Text = "&Limpar"
             .cmdLimpa.ImageIndex = 0

@@ -148,6 +148,7 @@ Public Class frmEmpresas
   Private Sub cmdLogo_Click(sender As System.Object, e As System.EventArgs) Handles cmdLogo.Click
     On Error Resume Next
     Dim OpenDialog1 As New OpenFileDialog
+    Dim imagem As Image
     With OpenDialog1
       .CheckFileExists = True
       .Multiselect = False
@@ -156,7 +157,10 @@ Public Class frmEmpresas
       .Filter = "Imagens (*.jpg, *.png, *.bmp)|*.jpg;*.png;*.bmp"
       If .ShowDialog = Windows.Forms.DialogResult.OK Then
         lbLogo.Text = .FileName
-        PictureBox1.Image = Bitmap.FromFile(lbLogo.Text)
+        ' A copy, as in preencheForm, so the chosen file is not kept locked.
+        imagem = Bitmap.FromFile(lbLogo.Text)
+        PictureBox1.Image = New Bitmap(imagem)
+        imagem.Dispose()
       End If
     End With
 
@@ -418,9 +422,6 @@ trataerro:
     On Error GoTo trataerro
     Dim filtroTexto As String
     With Me
-      ' This is set before the checks, so an early exit still leaves it True, and cmdLimpa then
-      ' clears the filter instead of only closing the panel.
-      filtrando = True
       If .cboCampo1.Text = "" And .cbocampo2.Text = "" Then
         MsgBox("Selecione o campo para ser filtrado", MsgBoxStyle.Exclamation, .Text)
         .cboCampo1.Select()
@@ -474,8 +475,8 @@ trataerro:
       If .txtFiltro1.Text <> "" Then
         filtroTexto = filtroTexto & Replace(.txtFiltro1.Text, "'", "''") & "%'"
       End If
-      If .rdE1.Checked Then filtroTexto = filtroTexto & " AND "
-      If .rdOu1.Checked Then filtroTexto = filtroTexto & " OR "
+      If .rdE1.Checked And filtroTexto <> "" Then filtroTexto = filtroTexto & " AND "
+      If .rdOu1.Checked And filtroTexto <> "" Then filtroTexto = filtroTexto & " OR "
 
       If .cbocampo2.Text <> "" Then
         filtroTexto = filtroTexto & .cbocampo2.Text & " LIKE '%"
@@ -484,6 +485,7 @@ trataerro:
         filtroTexto = filtroTexto & Replace(.txtFiltro2.Text, "'", "''") & "%'"
       End If
       bs.Filter = filtroTexto
+      filtrando = True
 
       .Filtro.Visible = False
       .cmdLimpa.Text = "&Limpar"

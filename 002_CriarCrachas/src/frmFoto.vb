@@ -87,8 +87,9 @@ Public Class frmFoto
         ' Carrega dispositivos disponíveis
         Call carregaDispositivos()
         '
-        ' Desabilita botão de desligar
+        ' Desabilita botão de desligar e o de salvar, até haver uma imagem
         cmdFechar.Enabled = False
+        cmdCapturar.Enabled = False
         '
         ' Verifica se há algum dispositivo disponível
         If cboDispositivo.Items.Count > 0 Then
@@ -325,8 +326,8 @@ Public Class frmFoto
     End Sub
 
     ''' <summary>
-    ''' picCaptura and PictureBox1 share one Image object. Image.FromFile keeps the file locked
-    ''' while that image is alive.
+    ''' picCaptura and PictureBox1 share one Image object, a copy of the file's image, so the
+    ''' file is not kept locked.
     ''' </summary>
     Private Sub cmdArquivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdArquivo.Click
         On Error Resume Next
@@ -334,6 +335,7 @@ Public Class frmFoto
         ' Declaração das variáveis locais
         '
         Dim cmdFoto As New OpenFileDialog
+        Dim imagem As Image
         '
         ' Configura a caixa de diálogo
         With cmdFoto
@@ -348,12 +350,14 @@ Public Class frmFoto
             If .ShowDialog() = DialogResult.OK Then
                 '
                 ' Atualiza foto
-                picCaptura.Image = Image.FromFile(.FileName)
+                imagem = Image.FromFile(.FileName)
+                picCaptura.Image = New Bitmap(imagem)
+                imagem.Dispose()
                 '
                 PictureBox1.Image = picCaptura.Image
                 '
-                ' Habilita o botão de salvar
-                cmdCapturar.Enabled = True
+                ' Habilita o botão de salvar se há imagem (um arquivo ilegível não dá nenhuma)
+                cmdCapturar.Enabled = Not IsNothing(picCaptura.Image)
                 '
             End If
         End With

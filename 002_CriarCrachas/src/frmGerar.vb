@@ -106,16 +106,21 @@ Public Class frmGerar
         ' Example: 378 at 125% gives 472.5, which becomes 472 when converted to Integer.
         newWidth = img.Width * ZoomValue / 100
         newHeight = img.Height * ZoomValue / 100
-        Dim zoomedImage As Image = New Bitmap(img, newWidth, newHeight)
+        Dim zoomedImage As Image = New Bitmap(newWidth, newHeight)
         Dim grafico = Graphics.FromImage(zoomedImage)
         grafico.InterpolationMode = InterpolationMode.HighQualityBicubic
+        grafico.DrawImage(img, 0, 0, newWidth, newHeight)
+        grafico.Dispose()
         Return zoomedImage
     End Function
 
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         On Error Resume Next
+        ' The preview replaced is disposed, unless it is the snapshot itself.
+        Dim anterior As Image = PictureBox1.Image
         PictureBox1.Image = ZoomImageFunction(imagem, NumericUpDown1.Value)
+        If Not anterior Is imagem Then anterior.Dispose()
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
@@ -141,7 +146,7 @@ Public Class frmGerar
     End Sub
 
     Private Sub cmdSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalvar.Click
-        On Error Resume Next
+        On Error GoTo trataerro
         With SaveFileDialog1
             .CheckFileExists = False
             .FileName = ("Cracha de " & Nome)
@@ -153,6 +158,9 @@ Public Class frmGerar
             End If
 
         End With
+        Exit Sub
+trataerro:
+        MsgBox("Erro ao salvar cracha" & Chr(13) & "==> " & Err.Description, MsgBoxStyle.Exclamation, Me.Text)
     End Sub
     Private Sub frmGerar_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         On Error Resume Next

@@ -40,7 +40,8 @@ Public Class FuncionariosTests
         Dim foto = CriarCrachas.My.MyProject.Forms.frmFoto
         Dim verdeImagem As New Bitmap(40, 50)
         Graphics.FromImage(verdeImagem).Clear(Color.Lime)
-        foto.picCaptura.Image = verdeImagem
+        ' The program releases the photo it shows, so it gets a copy.
+        foto.picCaptura.Image = New Bitmap(verdeImagem)
         foto.cmdCapturar.Enabled = True
         foto.cmdCapturar.PerformClick()
         Assert.True(frm.Enabled)
@@ -81,7 +82,7 @@ Public Class FuncionariosTests
         frm.txtNome.Text = "Eva Prado"
         frm.txtCPF.Text = "39053344705"
         frm.cboEmpresa.SelectedValue = "000002"
-        frm.PictureBox1.Image = verdeImagem
+        frm.PictureBox1.Image = New Bitmap(verdeImagem)
         frm.cmdSalvar.PerformClick()
         frm = Iniciar()
         Assert.Equal("Registro 4 de 4", frm.lbPosicao.Text)
@@ -132,6 +133,26 @@ Public Class FuncionariosTests
     End Sub
 
     <Fact>
+    Public Sub AFileLeftWithNoEmployeesIsReadAtTheNextStart()
+        LimparDados()
+        GravarDados({({"000001", "Alfa Ltda", "11222333000181", "Rua A, 1", "", ""})},
+                    {({"000001", "Ana Souza", "12345678909", "111", "SSP", "000001"})})
+        Dim frm = Iniciar()
+        Resposta = DialogResult.Yes
+        frm.cmdExcluir.PerformClick()
+        frm = Iniciar()
+        Assert.Equal(6, frm.gridFuncionarios.Columns.Count)
+        frm.cmdNovo.PerformClick()
+        frm.txtNome.Text = "Davi Rocha"
+        frm.txtCPF.Text = "52998224725"
+        frm.cboEmpresa.SelectedValue = "000001"
+        frm.cmdSalvar.PerformClick()
+        Assert.Empty(Mensagens)
+        Assert.Contains("<Nome>Davi Rocha</Nome>", Arquivo())
+        Fechar()
+    End Sub
+
+    <Fact>
     Public Sub PhotoScreenWithoutCaptureDevice()
         LimparDados()
         Dim frm = Iniciar()
@@ -141,6 +162,8 @@ Public Class FuncionariosTests
         Assert.False(frm.Enabled)
         Assert.Equal("Não ha dispositivo de captura instalado.", foto.cboDispositivo.Text)
         Assert.False(foto.cmdAtiva.Enabled)
+        ' Salvar waits for an image, so it cannot clear the photo with nothing.
+        Assert.False(foto.cmdCapturar.Enabled)
         foto.Close()
         Assert.True(frm.Enabled)
         Fechar()
