@@ -45,7 +45,7 @@ Public Class frmCrachas
             bs.DataSource = dt
 
             'inicial filtro
-            Call CarregaDados2()
+            Call CarregaCamposFiltro()
             With .CboOperador1
 
                 .Items.Add("=")
@@ -83,7 +83,7 @@ Public Class frmCrachas
     End Sub
 
 
-    Private Sub CarregaDados2()
+    Private Sub CarregaCamposFiltro()
         On Error Resume Next
         'carrega os campos para o filtro
         Dim i As Integer
@@ -808,7 +808,7 @@ trataerro:
     End Sub
 
 
-    Private Sub Filtro_MouseDown1(sender As Object, e As MouseEventArgs) Handles Filtro.MouseDown
+    Private Sub Filtro_MouseDown(sender As Object, e As MouseEventArgs) Handles Filtro.MouseDown
         On Error Resume Next
         Timer1.Enabled = True
         Timer1.Start()
@@ -816,7 +816,7 @@ trataerro:
         setpositions()
     End Sub
 
-    Private Sub Filtro_MouseUp1(sender As Object, e As MouseEventArgs) Handles Filtro.MouseUp
+    Private Sub Filtro_MouseUp(sender As Object, e As MouseEventArgs) Handles Filtro.MouseUp
         On Error Resume Next
         Timer1.Stop()
         setpositions()

@@ -44,7 +44,7 @@ Public Class frmEmpresas
     Filtro.Visible = False
     bs.DataSource = dte
 
-    CarregaDados()
+    CarregaCamposFiltro()
     CboOperador1.Items.Add("=")
     CboOperador1.Text = "="
     cboOperador2.Items.Add("=")
@@ -68,7 +68,7 @@ Public Class frmEmpresas
 
   End Sub
 
-  Private Sub CarregaDados()
+  Private Sub CarregaCamposFiltro()
     On Error Resume Next
     Dim i As Integer
     With gridEmpresa
@@ -556,7 +556,7 @@ trataerro:
     With Me.txtFiltro1
       .AutoCompleteCustomSource.Clear()
       For i = 0 To Me.gridEmpresa.Rows.Count - 1
-        ' The minus one undoes the blank item 0 added in CarregaDados.
+        ' The minus one undoes the blank item 0 added in CarregaCamposFiltro.
         .AutoCompleteCustomSource.Add(Me.gridEmpresa.Rows(i).Cells(Me.cboCampo1.SelectedIndex - 1).Value)
       Next
     End With
