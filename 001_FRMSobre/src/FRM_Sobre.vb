@@ -48,8 +48,8 @@ Public Class FRM_Sobre
             .LB_Bits.Text = String.Format("Versão:  {0}", Environment.OSVersion.Platform.ToString())
             ' Bytes are divided by 1048576 and rounded to whole megabytes, e.g. 8589934592 bytes
             ' shows as 8192.
-            .LB_MemoriaFisica.Text = String.Format("Memoria Fisica total:  {0} MBytes", Math.Round(My.Computer.Info.TotalPhysicalMemory / (1024 * 1024)), 2).ToString()
-            .LB_MemoriaDisponivel.Text = String.Format("Memoria Disponivel:  {0} MBytes", Math.Round(My.Computer.Info.AvailablePhysicalMemory / (1024 * 1024)), 2).ToString()
+            .LB_MemoriaFisica.Text = String.Format("Memoria Fisica total:  {0} MBytes", Math.Round(My.Computer.Info.TotalPhysicalMemory / (1024 * 1024)))
+            .LB_MemoriaDisponivel.Text = String.Format("Memoria Disponivel:  {0} MBytes", Math.Round(My.Computer.Info.AvailablePhysicalMemory / (1024 * 1024)))
             .LB_UserName.Text = String.Format("Usuário logado:  {0}", Environment.UserName)
             .LB_NomePC.Text = String.Format("Nome da maquina:  {0}", Environment.MachineName)
             .LB_Dominio.Text = String.Format("Domínio:  {0}", Environment.UserDomainName)

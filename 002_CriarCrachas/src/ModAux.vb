@@ -48,7 +48,7 @@ Module ModAux
         On Error Resume Next
         Dim i As Integer
         Dim strChar2 As String = ""
-        Dim igual As Integer = 0
+        Dim valorPar As Integer = 0
         i = 1
         Dim Tamanho As Integer = Len(sCodigo)
         Dim retorno As String = ""
@@ -56,14 +56,13 @@ Module ModAux
         While (i < Tamanho)
             strChar2 = Mid(sCodigo, i, 2)
             i = i + 2
-            igual = strChar2
-            If igual <= 49 Then
-                igual = igual + 48
+            valorPar = strChar2
+            If valorPar <= 49 Then
+                valorPar = valorPar + 48
             Else
-                igual = igual + 142
+                valorPar = valorPar + 142
             End If
-            retorno = retorno & Chr(igual)
-            strChar2 = ""
+            retorno = retorno & Chr(valorPar)
         End While
         If retorno <> Nothing Then retorno = "(" & retorno & ")"
         Return retorno

@@ -472,9 +472,7 @@ Public Class frmCrachas
             End If
             'salva foto
             If Not IsNothing(.PictureBox1.Image) Then
-                Dim formato As System.Drawing.Imaging.ImageFormat
-                formato = Imaging.ImageFormat.Jpeg
-                .PictureBox1.Image.Save(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg", formato)
+                .PictureBox1.Image.Save(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg", Imaging.ImageFormat.Jpeg)
             End If
 
         End With
@@ -545,7 +543,6 @@ trataerro:
         ''''''''''''''''''''''''''''''
         'pega foto
         ''''''''''''''''''''''''''''''
-        On Error Resume Next
         ' When no photo exists, FromFile fails and each following line is skipped, so foto is set
         ' to Nothing.
         img = Image.FromFile(Application.StartupPath & "/Fotos/" & txtCodigo.Text & ".jpg")
@@ -579,8 +576,6 @@ trataerro:
             Next
 
             .Show()
-            bmp = Nothing
-            img = Nothing
         End With
 
 

@@ -169,7 +169,6 @@ Public Class frmEmpresas
   Private Sub cmdSalvar_Click(sender As System.Object, e As System.EventArgs) Handles cmdSalvar.Click
     On Error GoTo trataerro
     Dim temp As DataRow
-    Dim imageFormat As System.Drawing.Imaging.ImageFormat
     Dim i As Integer
     With Me
       If .txtNome.Text = "" Then
@@ -236,8 +235,7 @@ Public Class frmEmpresas
       If Not IsNothing(.PictureBox1.Image) Then
         ' Any chosen format (jpg, png, bmp) is saved as JPEG under <code>.jpg, the only name
         ' preencheForm looks for.
-        imageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
-        .PictureBox1.Image.Save(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg", imageFormat)
+        .PictureBox1.Image.Save(Application.StartupPath & "/Logotipos/" & txtCodigo.Text & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
       End If
     End With
     cmdUltimo.PerformClick()

@@ -152,13 +152,6 @@ Public Class frmFoto
     Private Sub abreJanelaVisualizacao()
         On Error Resume Next
         '
-        ' Declaração das variáveis locais
-        Dim lghgtVideo As Integer
-        Dim lgwdtVideo As Integer
-        '
-        lghgtVideo = Me.picCaptura.Height
-        lgwdtVideo = Me.picCaptura.Width
-        '
         hHwnd = capCreateCaptureWindowA(iDevice, _
                                         WS_VISIBLE Or WS_CHILD, 0, 0, 640, 480, picCaptura.Handle.ToInt64, 0)
 
@@ -334,11 +327,11 @@ Public Class frmFoto
         '
         ' Declaração das variáveis locais
         '
-        Dim cmdFoto As New OpenFileDialog
+        Dim dlgFoto As New OpenFileDialog
         Dim imagem As Image
         '
         ' Configura a caixa de diálogo
-        With cmdFoto
+        With dlgFoto
             '
             .CheckFileExists = True
             .Multiselect = False

@@ -125,9 +125,6 @@ Public Class frmGerar
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
         On Error Resume Next
-        Static Aleatorio As New System.Random
-        Dim posicao As Integer = Aleatorio.Next(1, frmCrachas.gridFuncionarios.Rows.Count)
-
         Dim Pdialogo As New PrintDialog
         With Pdialogo
             .Document = PrintDocument1
