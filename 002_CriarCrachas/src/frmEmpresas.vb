@@ -19,6 +19,7 @@ Public Class frmEmpresas
 
   Private Sub frmEmpresas_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
     On Error Resume Next
+    Call limpafrm()
     frmCrachas.Enabled = True
   End Sub
 

@@ -90,4 +90,28 @@ Public Class EmpresasTests
         Assert.Equal(antes, Arquivo())
         Fechar()
     End Sub
+
+    <Fact>
+    Public Sub AFilterEndsWhenTheScreenClosesAndTheEmployeeKeepsTheCompany()
+        LimparDados()
+        GravarExemplo()
+        Dim frm = Iniciar()
+        frm.CadastrosToolStripMenuItem.PerformClick()
+        Dim empresas = CriarCrachas.My.MyProject.Forms.frmEmpresas
+        empresas.cmdBusca.PerformClick()
+        empresas.cboCampo1.Text = "Nome"
+        empresas.txtFiltro1.Text = "Alf"
+        empresas.cmdAplica.PerformClick()
+        Assert.Equal(1, empresas.gridEmpresa.Rows.Count)
+        empresas.Close()
+
+        Assert.Equal(2, frm.cboEmpresa.Items.Count)
+        ' Carla Dias, shown last, is with Beta SA, which the filter hid.
+        frm.cmdAlterar.PerformClick()
+        frm.cmdSalvar.PerformClick()
+        Dim ds As New DataSet
+        ds.ReadXml(Path.Combine(Pasta, "Funcionarios.xml"))
+        Assert.Equal("000002", ds.Tables(0).Rows(2)("Empresa"))
+        Fechar()
+    End Sub
 End Class
