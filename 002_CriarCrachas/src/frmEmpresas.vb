@@ -5,6 +5,9 @@ Public Class frmEmpresas
   Dim alteracao As Boolean
   Dim filtrando As Boolean
   Dim bs As New BindingSource
+  ' The company shown on the employee screen when this form opened. Its list is bound to dte too,
+  ' so the filter moves it; FormClosing clears the filter and shows this company again.
+  Dim empresaFuncionario As Object
 
   ''' <summary>
   ''' Records the panel and cursor positions that Timer1_Tick measures movement from.
@@ -20,11 +23,13 @@ Public Class frmEmpresas
   Private Sub frmEmpresas_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
     On Error Resume Next
     Call limpafrm()
+    frmCrachas.cboEmpresa.SelectedValue = empresaFuncionario
     frmCrachas.Enabled = True
   End Sub
 
   Private Sub frmEmpresas_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
     On Error Resume Next
+    empresaFuncionario = frmCrachas.cboEmpresa.SelectedValue
     cmdNovo.Visible = True
     lbLogo.Visible = False
     cmdSalvar.Visible = False

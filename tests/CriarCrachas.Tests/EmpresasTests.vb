@@ -107,8 +107,10 @@ Public Class EmpresasTests
 
         Assert.Equal(2, frm.cboEmpresa.Items.Count)
         ' Carla Dias, shown last, is with Beta SA, which the filter hid.
+        Assert.Equal("Beta SA", frm.cboEmpresa.Text)
         frm.cmdAlterar.PerformClick()
         frm.cmdSalvar.PerformClick()
+        Assert.Empty(Mensagens)
         Dim ds As New DataSet
         ds.ReadXml(Path.Combine(Pasta, "Funcionarios.xml"))
         Assert.Equal("000002", ds.Tables(0).Rows(2)("Empresa"))
